@@ -205,6 +205,8 @@ tCRit:
 			' An InputLen of 0 makes each read of Input return everything in the receive buffer
 			' rather than a fixed number of characters.
 			MSComm1.InputLen = 0
+			MSComm1.CommPort = gCP
+			MSComm1.Settings = My.Forms.frmPorts.Settings
 			MSComm1.PortOpen = True
 		Else
 			txtERROR.Text = "No COM Port Selected"
