@@ -36,8 +36,9 @@ Friend Class frmPorts
 	End Sub
 	
 	Private Sub cmdExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Click
-		' Hiding keeps this form and its Settings alive.
-		Me.Hide()
+		' Closing a modal dialog only hides it, which keeps this form and its Settings alive; unlike
+		' Hide, it also ends the dialog under Mono with the main form enabled again.
+		Me.Close()
 	End Sub
 	
 	Private Sub frmPorts_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
