@@ -76,12 +76,13 @@ Namespace Global.Stubs
 		' Hands a command to the instrument; a query leaves its reply pending.
 		Private Sub Query(ByVal Addr As String, ByVal Cmd As String)
 			If Not Cmd.Contains("?") Then Return
-			If UCase(Cmd.Trim()) = "*IDN?" Then
+			Dim Asked As String = UCase(Cmd.Trim())
+			If Asked = "*IDN?" Then
 				Pending = "Stand-in instrument at GPIB address " & Addr
 			Else
 				' Any other query reads a number that follows from the query and the address.
 				Dim Sum As Integer = Val(Addr)
-				For Each C As Char In UCase(Cmd.Trim())
+				For Each C As Char In Asked
 					Sum += AscW(C)
 				Next
 				Pending = CStr(Sum Mod 1000)
