@@ -584,10 +584,19 @@ tCRit:
 		If DevSet = 1 Then
 			MSComm1.Output = "SPOLL " & Addr & Chr(13)
 			Dim rStr As String = ""
-			' This loop has no pass limit. It returns only once a CRLF arrives.
+			'*** Timer to avoid hang ***
+			Dim tMark As Integer = 0
 			Do
 				Application.DoEvents()
 				rStr = rStr & MSComm1.Input
+				If tMark > 40000 Then
+					txtERROR.Text = "Program Timeout - 4895 not replying"
+					txtERROR.Visible = True
+					Beep()
+					txtResp.Text = "Bad response =" & rStr
+					Exit Sub
+				End If
+				tMark = tMark + 1
 			Loop Until InStr(rStr, Chr(13) & Chr(10)) <> 0
 
 			' *** Sends data to response if proper address was sent

@@ -1,9 +1,11 @@
-' Plain stand-in for the 4895 GPIB/serial converter on COM1, with one GPIB instrument behind it.
+' Plain stand-in for the 4895 GPIB/serial converter on COM1, with one GPIB instrument behind it at
+' address 5; no device answers at any other address.
 ' It takes the commands that the program sends and answers as the program expects; it is no GPIB
 ' simulator. Commands end in CR, replies in CR LF, and letter case does not matter.
 Namespace Global.Stubs
 	Public Class Converter4895
 		Private Shared ReadOnly OnCOM1 As New Converter4895()
+		Private Const InstrumentAddr As Integer = 5
 
 		Private Unfinished As String = ""   ' what has come since the last CR
 		' The instrument's reply to its last query, until it is read or cleared.
@@ -59,23 +61,23 @@ Namespace Global.Stubs
 				Case "WRT"
 					WrtAddr = Addr
 				Case "ENTER", "RD"
-					If Pending IsNot Nothing Then
+					If Pending IsNot Nothing AndAlso Val(Addr) = InstrumentAddr Then
 						Replies.Add(Pending)
 						' RD follows the reply with its byte count, CR LF included.
 						If Verb = "RD" Then Replies.Add(CStr(Pending.Length + 2))
 						Pending = Nothing
 					End If
 				Case "SPOLL"
-					Replies.Add(If(Pending Is Nothing, "0", "16"))
+					If Val(Addr) = InstrumentAddr Then Replies.Add(If(Pending Is Nothing, "0", "16"))
 				Case "CLEAR"
-					Pending = Nothing
+					If Val(Addr) = InstrumentAddr Then Pending = Nothing
 			End Select
 			Return Replies
 		End Function
 
 		' Hands a command to the instrument; a query leaves its reply pending.
 		Private Sub Query(ByVal Addr As String, ByVal Cmd As String)
-			If Not Cmd.Contains("?") Then Return
+			If Val(Addr) <> InstrumentAddr OrElse Not Cmd.Contains("?") Then Return
 			Dim Asked As String = UCase(Cmd.Trim())
 			If Asked = "*IDN?" Then
 				Pending = "Stand-in instrument at GPIB address " & Addr

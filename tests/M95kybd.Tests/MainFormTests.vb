@@ -1,4 +1,5 @@
-' Drives frmMain as a user does, with the 4895 stand-in on COM1 and nothing on COM2.
+' Drives frmMain as a user does, with the 4895 stand-in on COM1 (its instrument at address 5) and
+' nothing on COM2.
 Public Class MainFormTests
 	Implements IDisposable
 
@@ -251,7 +252,7 @@ Public Class MainFormTests
 	End Sub
 
 	<Fact>
-	Public Sub SerialPollShowsAPendingReplyUntilDeviceClear()
+	Public Sub SerialPollShowsAPendingReplyUntilDeviceClearAndTimesOutWithNoDevice()
 		Initialize()
 		SetDevice("5")
 		Main.ckAuto.Checked = False
@@ -262,6 +263,11 @@ Public Class MainFormTests
 		Assert.Equal("Selected Device Clear sent to device 05", Main.txtResp.Text)
 		Main.cmdSPOLL.PerformClick()
 		Assert.Equal("Device 05 Serial Poll Response = 0" & Chr(13) & Chr(10), Main.txtResp.Text)
+		' No device answers at address 7.
+		SetDevice("7")
+		Main.cmdSPOLL.PerformClick()
+		Assert.Equal("Program Timeout - 4895 not replying", Main.txtERROR.Text)
+		Assert.True(Main.txtERROR.Visible)
 	End Sub
 
 	<Fact>
