@@ -28,6 +28,8 @@ Module Module1
 		T0 = VB.Timer
 		Do
 			T1 = VB.Timer
+			' Timer goes back to 0 at midnight; adding a day's seconds keeps the wait its length.
+			If T1 < T0 Then T1 = T1 + 86400
 			System.Windows.Forms.Application.DoEvents()
 		Loop Until (T1 - T0) > Sec
 	End Sub
