@@ -28,14 +28,14 @@ Friend Class frmMain
 	' CmdLPFlg is set to 1 when a command loop is selected
 	Private CmdLPFlg As Short
 	' LpCtr toggles for command loops
-	Dim LpCtr As Short
+	Dim LpCtr As Integer
 	' RstTime is set to 1 after Reset is pushed so it does
 	' not fire accidentally
 	Private RstTime As Short
 	' CmdStr is the assembled command
 	Dim CmdStr As String
 	' Dev is set to Device address
-	Dim Dev As Short
+	Dim Dev As Integer
 	'*** Others ***
 	Dim Instring As String
 	' ---- Variable Declaration -------------------
@@ -525,7 +525,7 @@ tCRit:
 		' Sends Command to the 4895 to set the Controller
 		' Address of the 4895
 
-		Dim Ctl As Short
+		Dim Ctl As Integer
 
 		txtERROR.Visible = False
 		RstTime = 0

@@ -132,6 +132,9 @@ Public Class MainFormTests
 		Main.txtCtlrAddr.Text = "3"
 		Main.cmdSetCtlr.PerformClick()
 		Assert.Equal("Controller address set to  3", Main.txtResp.Text)
+		Main.txtCtlrAddr.Text = "40000"
+		Main.cmdSetCtlr.PerformClick()
+		Assert.Equal("Controller address set to  40000", Main.txtResp.Text)
 	End Sub
 
 	<Fact>
@@ -145,6 +148,9 @@ Public Class MainFormTests
 		SetDevice("31")
 		Assert.Equal("Device Address out of range", Main.txtERROR.Text)
 		Assert.True(Main.txtERROR.Visible)
+		Main.txtERROR.Text = ""
+		SetDevice("40000")
+		Assert.Equal("Device Address out of range", Main.txtERROR.Text)
 	End Sub
 
 	' --- Send, Auto Format ---
