@@ -110,7 +110,7 @@ Friend Class frmMain
 				GoTo tCRit
 			End If
 			tMark = tMark + 1
-		Loop Until InStr(rStr, Chr(13) & Chr(10)) <> 0
+		Loop Until InStr(rStr, NL) <> 0
 
 		'*** Gets data in buffer ***
 		Instring = rStr
@@ -134,7 +134,7 @@ Friend Class frmMain
 					GoTo tCRit
 				End If
 				tMark = tMark + 1
-			Loop Until InStr(rStr, Chr(13) & Chr(10)) <> 0
+			Loop Until InStr(rStr, NL) <> 0
 			Instring = Instring & rStr
 			Tdelay(0.1)
 		Loop
@@ -298,7 +298,7 @@ tCRit:
 						Exit Sub
 					End If
 					tMark = tMark + 1
-				Loop Until InStr(rStr, Chr(13) & Chr(10)) <> 0
+				Loop Until InStr(rStr, NL) <> 0
 				'*** If Display all char set ***
 				If ckDispAll.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 					' Without Display All only the first reply, cut before its LF, is shown. The
@@ -597,7 +597,7 @@ tCRit:
 					Exit Sub
 				End If
 				tMark = tMark + 1
-			Loop Until InStr(rStr, Chr(13) & Chr(10)) <> 0
+			Loop Until InStr(rStr, NL) <> 0
 
 			' *** Sends data to response if proper address was sent
 			txtResp.Text = "Device " & Addr & " Serial Poll Response = " & rStr
