@@ -664,9 +664,7 @@ tCRit:
 		RstTime = 0
 
 		txtERROR.Visible = False
-		Dim Rev As String
-		Rev = "Revised 05-08-2007"
-		txtRev.Text = Rev
+		txtRev.Text = "Revised 05-08-2007"
 		combCmd.Text = ""
 		combCmd.Items.Insert(0, "*esr?")
 		combCmd.Items.Insert(1, "*idn?")
